@@ -1,0 +1,137 @@
+''' <summary>
+''' The program's jobs, as its main window joins them. Each test runs on a thread of its own: My.Forms
+''' keeps a default Ventana for each thread, so each test starts with a new main window.
+''' </summary>
+Public Class PruebasVentana
+
+    Private Shared Sub EnHilo(prueba As Action)
+        Dim fallo As Exception = Nothing
+        Dim hilo As New Threading.Thread(New Threading.ThreadStart(
+            Sub()
+                Try
+                    prueba()
+                Catch ex As Exception
+                    fallo = ex
+                Finally
+                    For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                        f.Dispose()
+                    Next
+                End Try
+            End Sub))
+        hilo.Start()
+        hilo.Join()
+        If fallo IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(fallo).Throw()
+    End Sub
+
+    ''' <summary>
+    ''' Answers the first visible form that fits, from a timer on this thread that modal loops keep ticking.
+    ''' </summary>
+    Private Shared Sub AlAbrirse(cual As Func(Of Form, Boolean), respuesta As Action(Of Form))
+        Dim reloj As New Timer With {.Interval = 50}
+        AddHandler reloj.Tick,
+            Sub()
+                Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso cual(x))
+                If f IsNot Nothing Then
+                    reloj.Dispose()
+                    respuesta(f)
+                End If
+            End Sub
+        reloj.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Shows this thread's default Ventana, the one that Ventana2 writes to.
+    ''' </summary>
+    Private Shared Function MostrarVentana() As Ventana
+        Dim v = Comunicacion_serial_prueba.My.MyProject.Forms.Ventana
+        v.Show()
+        Return v
+    End Function
+
+    Private Shared Sub ResponderVentana2(respuesta As Action(Of Ventana2))
+        AlAbrirse(Function(f) TypeOf f Is Ventana2, Sub(f) respuesta(CType(f, Ventana2)))
+    End Sub
+
+    <Fact>
+    Public Sub TeclaMuestraSuCombinacionAceptarLaCambiaYCancelarNo()
+        EnHilo(Sub()
+                   Dim v = MostrarVentana()
+                   Dim vista As String = Nothing
+                   ResponderVentana2(Sub(d)
+                                         vista = d.Combinacion.Text
+                                         d.Combinacion.Text = "^a"
+                                         d.Aceptar.PerformClick()
+                                     End Sub)
+                   v.Tecla3.PerformClick()
+                   Assert.Equal("^x", vista)
+                   Assert.Equal("^a", v.Tecla3.Text)
+
+                   ResponderVentana2(Sub(d)
+                                         d.Combinacion.Text = "^b"
+                                         d.Cancelar.PerformClick()
+                                     End Sub)
+                   v.Tecla3.PerformClick()
+                   Assert.Equal("^a", v.Tecla3.Text)
+               End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Presses a key in Ventana2's box: raises the box's KeyDown as the keyboard would, and tells
+    ''' whether the handler kept the box from handling the key itself.
+    ''' </summary>
+    Private Shared Function Pulsar(d As Ventana2, texto As String, tecla As Keys) As Boolean
+        d.Combinacion.Text = texto
+        Dim e As New KeyEventArgs(tecla)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+            Invoke(d.Combinacion, {e})
+        Return e.SuppressKeyPress
+    End Function
+
+    <Fact>
+    Public Sub EnterAceptaYEscapeCierraSinCambiar()
+        EnHilo(Sub()
+                   Dim v = MostrarVentana()
+                   Dim suprimidas As New List(Of Boolean)
+                   ResponderVentana2(Sub(d) suprimidas.Add(Pulsar(d, "abc", Keys.Enter)))
+                   v.Tecla1.PerformClick()
+                   Assert.Equal("abc", v.Tecla1.Text)
+
+                   ResponderVentana2(Sub(d) suprimidas.Add(Pulsar(d, "xyz", Keys.Escape)))
+                   v.Tecla1.PerformClick()
+                   Assert.Equal("abc", v.Tecla1.Text)
+                   Assert.Equal({True, True}, suprimidas)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AyudaVuelveAMostrarLaMismaVentana3TrasCerrarla()
+        EnHilo(Sub()
+                   Dim v = MostrarVentana()
+                   v.Ayuda.PerformClick()
+                   Dim ayuda = Application.OpenForms.OfType(Of Ventana3)().Single()
+                   Assert.NotNull(ayuda.PictureBox1.Image)
+                   Assert.NotEmpty(ayuda.Label5.Text)
+
+                   ayuda.Close()
+                   Assert.False(ayuda.Visible)
+                   v.Ayuda.PerformClick()
+                   Assert.True(ayuda.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LeyendaSinArchivoLoDice()
+        EnHilo(Sub()
+                   Dim v = MostrarVentana()
+                   v.Ayuda.PerformClick()
+                   Assert.False(File.Exists(Path.Combine(Application.StartupPath, "Leyenda.txt")))
+                   Dim aviso As String = Nothing
+                   AlAbrirse(Function(f) f.Text = "Error", Sub(f)
+                                                               aviso = f.Text
+                                                               f.Close()
+                                                           End Sub)
+                   Application.OpenForms.OfType(Of Ventana3)().Single().Leyenda.PerformClick()
+                   Assert.Equal("Error", aviso)
+               End Sub)
+    End Sub
+End Class
