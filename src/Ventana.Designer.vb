@@ -22,11 +22,14 @@ Partial Class Ventana
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Me.Tecla1 = New System.Windows.Forms.Button()
         Me.Tecla2 = New System.Windows.Forms.Button()
         Me.Tecla3 = New System.Windows.Forms.Button()
         Me.Tecla4 = New System.Windows.Forms.Button()
         Me.Ayuda = New System.Windows.Forms.Button()
+        Me.SerialPort1 = New System.IO.Ports.SerialPort(Me.components)
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.SuspendLayout()
         '
         'Tecla1
@@ -94,6 +97,10 @@ Partial Class Ventana
         Me.Ayuda.Text = "Ayuda"
         Me.Ayuda.UseVisualStyleBackColor = False
         '
+        'Timer1
+        '
+        Me.Timer1.Enabled = True
+        '
         'Ventana
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -116,4 +123,6 @@ Partial Class Ventana
     Friend WithEvents Tecla3 As Button
     Friend WithEvents Tecla4 As Button
     Friend WithEvents Ayuda As Button
+    Friend WithEvents SerialPort1 As System.IO.Ports.SerialPort
+    Friend WithEvents Timer1 As Timer
 End Class
