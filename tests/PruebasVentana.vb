@@ -159,6 +159,12 @@ Public Class PruebasVentana
                 Assert.False(ayuda.Visible)
                 v.Ayuda.PerformClick()
                 Assert.True(ayuda.Visible)
+
+                ' Windows asks each window so when it shuts down or logs off: the help may not refuse.
+                Dim apagado As New FormClosingEventArgs(CloseReason.WindowsShutDown, False)
+                GetType(Form).GetMethod("OnFormClosing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                    Invoke(ayuda, {apagado})
+                Assert.False(apagado.Cancel)
             End Sub)
     End Sub
 
